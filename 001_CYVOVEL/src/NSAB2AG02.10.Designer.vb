@@ -1,0 +1,49 @@
+Partial Class NSAB2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdEnd As System.Windows.Forms.Button
+    Public WithEvents cmdClear As System.Windows.Forms.Button
+    Public WithEvents cmdExec As System.Windows.Forms.Button
+    Public WithEvents txtJGSNo As System.Windows.Forms.TextBox
+    Public WithEvents lblJGSNo As System.Windows.Forms.Label
+    Public WithEvents lblTeiseiYMD As System.Windows.Forms.Label
+    Public WithEvents tabView As TabControl
+    Public WithEvents _tabView_TabPage0 As TabPage
+    Public WithEvents fraKanrisya As GroupBox
+    Public WithEvents txtJyusyoKjK As TextBox
+    Public WithEvents txtJyusyoKnK As TextBox
+    Public WithEvents txtShimeiKjK As TextBox
+    Public WithEvents txtShimeiKnK As TextBox
+    Public WithEvents lblJyusyoKjK As Label
+    Public WithEvents lblJyusyoKnK As Label
+    Public WithEvents lblYubinNoK As Label
+    Public WithEvents lblShimeiKnK As Label
+    Public WithEvents lblShimeiKjK As Label
+    Public WithEvents fraSonota As GroupBox
+    Public WithEvents cmbSVSCd As ComboBox
+    Public WithEvents Label1 As Label
+    Public WithEvents lblSVSCd As Label
+    Public WithEvents cmbTKBCd As ComboBox
+    Public WithEvents lblJSaiYMD As Label
+    Public WithEvents lblJKaiYMD As Label
+    Public WithEvents lblJHaiYMD As Label
+    Public WithEvents lblJKyuYMD As Label
+    Public WithEvents lblTKBCd As Label
+    Public WithEvents fraJigyosya As GroupBox
+    Public WithEvents txtFaxNoJ As TextBox
+    Public WithEvents txtTelNoJ As TextBox
+    Public WithEvents txtJyusyoKjJ As TextBox
+    Public WithEvents txtJyusyoKnJ As TextBox
+    Public WithEvents txtMeisyouKnJ As TextBox
+    Public WithEvents txtMeisyouKjJ As TextBox
+    Public WithEvents lblYubinNoJ As Label
+    Public WithEvents lblTelNoJ As Label
+    Public WithEvents lblJyusyoKjJ As Label
+    Public WithEvents lblMeisyouKjJ As Label
+    Public WithEvents lblMeisyouKnJ As Label
+    Public WithEvents lblFaxNoJ As Label
+    Public WithEvents lblJyusyoKnJ As Label
+    Public WithEvents _tabView_TabPage1 As TabPage
+    Public WithEvents cmdTeiinKBNHelp As Button
+    Public WithEvents txtTeiinKBN As TextBox
+End Class

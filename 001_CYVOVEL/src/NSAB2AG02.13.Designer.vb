@@ -1,0 +1,54 @@
+Partial Class NSAB2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmbJSTKKyodoUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKaishoTGenUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSSTGKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblHSKKUM As System.Windows.Forms.Label
+    Public WithEvents txtJSTKKyodoUM As System.Windows.Forms.Label
+    Public WithEvents lblSSTGKUM As System.Windows.Forms.Label
+    Public WithEvents txtSHSTUM As System.Windows.Forms.Label
+    Public WithEvents lblYuSikakuHUM As System.Windows.Forms.Label
+    Public WithEvents cmbKikanRenKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblKikanRenKUM As System.Windows.Forms.Label
+    Public WithEvents cmbYuSikakuHUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKaishoTGenKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblKaishoTGenKBN As System.Windows.Forms.Label
+    Public WithEvents lblKaishoTGenUM As System.Windows.Forms.Label
+    Public WithEvents lblJidouSDUM As System.Windows.Forms.Label
+    Public WithEvents lblMigakuSKBN As System.Windows.Forms.Label
+    Public WithEvents cmbJidouSDUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbMigakuSKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblSyougaijiKBN As System.Windows.Forms.Label
+    Public WithEvents lblKangoJudoUM As System.Windows.Forms.Label
+    Public WithEvents lblKangoUM As System.Windows.Forms.Label
+    Public WithEvents cmbSyougaijiKBN As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKangoJudoUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKangoUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKSSabisuKBN As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKSSTaiseiUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblKSSTaiseiUM As System.Windows.Forms.Label
+    Public WithEvents lblKSSabisuKBN As System.Windows.Forms.Label
+    Public WithEvents txtShisyoCD As System.Windows.Forms.TextBox
+    Public WithEvents cmbSougeiJudoUM As System.Windows.Forms.ComboBox
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Public WithEvents lblShisyoCD As System.Windows.Forms.Label
+    Public WithEvents cmbShiteikanrKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblShiteikanrKBN As System.Windows.Forms.Label
+    Public WithEvents txtHSKKUM As System.Windows.Forms.TextBox
+    Public WithEvents txtHSKKUMHELP As System.Windows.Forms.Button
+    Public WithEvents lblJidouNiSDUM As System.Windows.Forms.Label
+    Public WithEvents cmbJidouNiSDUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblJiSKSLackYMD As System.Windows.Forms.Label
+    Public WithEvents cmbJiSKSLackUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblJiSKSLackUM As System.Windows.Forms.Label
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents cmbSyokuinUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSKetujyoStYMD As System.Windows.Forms.Label
+    Public WithEvents lblSeisinSGUM As System.Windows.Forms.Label
+    Public WithEvents lblYouiryoujiUM As System.Windows.Forms.Label
+    Public WithEvents lblKoudouSGUM As System.Windows.Forms.Label
+    Public WithEvents lblJihyoukaMUM As System.Windows.Forms.Label
+    Public WithEvents cmbSeisinSGUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbYouiryoujiUM As System.Windows.Forms.ComboBox
+End Class

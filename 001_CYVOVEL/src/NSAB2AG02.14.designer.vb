@@ -1,0 +1,55 @@
+Partial Class NSAB2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmbKoudouSGUM As System.Windows.Forms.ComboBox
+    Public WithEvents EvaluationCombo As System.Windows.Forms.ComboBox
+    Public WithEvents LifeActivityCombo As System.Windows.Forms.ComboBox
+    Public WithEvents LifeActivityLabel As System.Windows.Forms.Label
+    Public WithEvents BusinessChangeLabel As System.Windows.Forms.Label
+    Public WithEvents cmbFKKaizenKsKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblFKKaizenKsKBN As System.Windows.Forms.Label
+    Public WithEvents lblFKKaizenKsUM As System.Windows.Forms.Label
+    Public WithEvents cmbFKKaizenKsUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmdShokiboGCUMHelp As System.Windows.Forms.Button
+    Public WithEvents cmdJidouSDUMHelp As System.Windows.Forms.Button
+    Public WithEvents cmbPTUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblPTUM As System.Windows.Forms.Label
+    Public WithEvents cmbShuSSienSHUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblShuSSienSHUM As System.Windows.Forms.Label
+    Public WithEvents cmbSWHUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSWHUM As System.Windows.Forms.Label
+    Public WithEvents txtSenSienUMHelp As System.Windows.Forms.Button
+    Public WithEvents txtSenSienUM As System.Windows.Forms.TextBox
+    Public WithEvents lblSenSienUM As System.Windows.Forms.Label
+    Public WithEvents BuCombo As System.Windows.Forms.ComboBox
+    Public WithEvents BuLabel As System.Windows.Forms.Label
+    Public WithEvents KksktsHelpButton As System.Windows.Forms.Button
+    Public WithEvents cmbCTKKSienUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblCTKKSienUM As System.Windows.Forms.Label
+    Public WithEvents cmbProgramMGUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblProgramMGUM As System.Windows.Forms.Label
+    Public WithEvents CkkCombo As System.Windows.Forms.ComboBox
+    Public WithEvents CkkLabel As System.Windows.Forms.Label
+    Public WithEvents ElapsedCombo As System.Windows.Forms.ComboBox
+    Public WithEvents ElapsedLabel As System.Windows.Forms.Label
+    Public WithEvents KstKyokaLabel As System.Windows.Forms.Label
+    Public WithEvents KstKyokaCombo As System.Windows.Forms.ComboBox
+    Public WithEvents lblJinkoNaijiUM As System.Windows.Forms.Label
+    Public WithEvents cmbJinkoNaijiUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblCKKJUM As System.Windows.Forms.Label
+    Public WithEvents cmbCKKJUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSSSKansenTUM As System.Windows.Forms.Label
+    Public WithEvents cmbSSSKansenTUM As System.Windows.Forms.ComboBox
+    Public WithEvents ContinuationLabel As System.Windows.Forms.Label
+    Public WithEvents ContinuationCombo As System.Windows.Forms.ComboBox
+    Public WithEvents InformationLabel As System.Windows.Forms.Label
+    Public WithEvents InformationCombo As System.Windows.Forms.ComboBox
+    Public WithEvents IndividualLabel As System.Windows.Forms.Label
+    Public WithEvents IndividualCombo As System.Windows.Forms.ComboBox
+    Public WithEvents ExpressLabel As System.Windows.Forms.Label
+    Public WithEvents ExpressCombo As System.Windows.Forms.ComboBox
+    Public WithEvents AbuseLabel As System.Windows.Forms.Label
+    Public WithEvents AbuseCombo As System.Windows.Forms.ComboBox
+    Public WithEvents lblCSKyotenTUM As System.Windows.Forms.Label
+    Public WithEvents cmbCSKyotenTUM As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class NSAA2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdEnd As System.Windows.Forms.Button
+    Public WithEvents cmdClear As System.Windows.Forms.Button
+    Public WithEvents cmdExec As System.Windows.Forms.Button
+    Public WithEvents cmbIdouKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblSVTanniNo As System.Windows.Forms.Label
+    Public WithEvents lblYakanRiSU As System.Windows.Forms.Label
+    Public WithEvents lblJSSK2UM As System.Windows.Forms.Label
+    Public WithEvents cmbJJSUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblJJSUM As System.Windows.Forms.Label
+    Public WithEvents lblJikatuUM1 As System.Windows.Forms.Label
+    Public WithEvents cmbJSSK1KUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSISUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJirituUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbTankiUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbYakanSUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJSSK2UM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSKiboUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJyoukinUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbTSyokuUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbHoumonUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbShinkeiUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSSTSUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbYakanUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJikatuUM2 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbEiyoKJ As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKyodoUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSJSisetuKBN As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJSSKUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJSSK1JUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJikatuUM1 As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKeikaKBN As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSougeiUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblJSSKUM As System.Windows.Forms.Label
+    Public WithEvents lblJyoukinUM As System.Windows.Forms.Label
+    Public WithEvents lblHoumonUM As System.Windows.Forms.Label
+    Public WithEvents lblSSTSUM As System.Windows.Forms.Label
+    Public WithEvents lblYakanUM As System.Windows.Forms.Label
+    Public WithEvents lblKyodoUM2 As System.Windows.Forms.Label
+    Public WithEvents lblSKiboUM As System.Windows.Forms.Label
+    Public WithEvents lblTSyokuUM As System.Windows.Forms.Label
+    Public WithEvents lblJirituUM As System.Windows.Forms.Label
+    Public WithEvents lblTankiUM As System.Windows.Forms.Label
+    Public WithEvents lblYakanSUM As System.Windows.Forms.Label
+    Public WithEvents lblShinkeiUM As System.Windows.Forms.Label
+    Public WithEvents lblMokuUM As System.Windows.Forms.Label
+End Class

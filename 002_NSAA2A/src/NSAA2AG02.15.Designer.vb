@@ -1,0 +1,49 @@
+Partial Class NSAA2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmbSSKKSKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSSKKSKUM As System.Windows.Forms.Label
+    Public WithEvents cmbSISTKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSISTKUM As System.Windows.Forms.Label
+    Public WithEvents cmbTSSKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblTSSKUM As System.Windows.Forms.Label
+    Public WithEvents cmbSSTJKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSSTJKUM As System.Windows.Forms.Label
+    Public WithEvents cmbRTKUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbHKRKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblFSSHUM As System.Windows.Forms.Label
+    Public WithEvents lblRTKUM As System.Windows.Forms.Label
+    Public WithEvents lblHKRKUM As System.Windows.Forms.Label
+    Public WithEvents cmbSKKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSKKUM As System.Windows.Forms.Label
+    Public WithEvents cmbTJKKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblTJKKBN As System.Windows.Forms.Label
+    Public WithEvents cmbSVSCd As System.Windows.Forms.ComboBox
+    Public WithEvents _tabView_TabPage4 As System.Windows.Forms.TabPage
+    Public WithEvents txtTakiTeiinKBN As System.Windows.Forms.TextBox
+    Public WithEvents lblIkoUneiＪUM As System.Windows.Forms.Label
+    Public WithEvents cmbIkoUneiJUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblIkoHosyoTaniSU As System.Windows.Forms.Label
+    Public WithEvents cmbKaiJoseiKUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSyutaruSVSCd As System.Windows.Forms.ComboBox
+    Public WithEvents lblSyutaruSVSCd As System.Windows.Forms.Label
+    Public WithEvents lblKaiJoseiKUM As System.Windows.Forms.Label
+    Public WithEvents lblKaiJoseiKPaKBN As System.Windows.Forms.Label
+    Public WithEvents lblTakiTeiinKBN As System.Windows.Forms.Label
+    Public WithEvents lblSyokiboGCUM As System.Windows.Forms.Label
+    Public WithEvents lblSinriSKHUM As System.Windows.Forms.Label
+    Public WithEvents cmbSyokiboGCUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSinriSKHUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSFShisetuSUM As System.Windows.Forms.Label
+    Public WithEvents lblJChitekiSUM As System.Windows.Forms.Label
+    Public WithEvents cmbSFShisetuSUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbJChitekiSUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblShokuSidoTUM As System.Windows.Forms.Label
+    Public WithEvents lblYKSienUM As System.Windows.Forms.Label
+    Public WithEvents cmbShokuSidoTUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbYKSienUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSuroTJisekiKB As System.Windows.Forms.Label
+    Public WithEvents lblEYhaiciUM As System.Windows.Forms.Label
+    Public WithEvents cmbSuroTJisekiKB As System.Windows.Forms.ComboBox
+    Public WithEvents cmbEYhaiciUM As System.Windows.Forms.ComboBox
+End Class

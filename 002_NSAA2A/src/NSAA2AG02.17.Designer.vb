@@ -1,0 +1,52 @@
+Partial Class NSAA2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmbYakanSKKBN As System.Windows.Forms.ComboBox
+    Public WithEvents Label253 As System.Windows.Forms.Label
+    Public WithEvents cmdTakiTeiinKBNHelp As System.Windows.Forms.Button
+    Public WithEvents txtMokuUM As System.Windows.Forms.TextBox
+    Public WithEvents cmdMokuUMHelp As System.Windows.Forms.Button
+    Public WithEvents cmdSougeiUMHelp As System.Windows.Forms.Button
+    Public WithEvents cmdTJKKBNHelp As System.Windows.Forms.Button
+    Public WithEvents cmdFSSHUMHelp As System.Windows.Forms.Button
+    Public WithEvents txtFSSHUM As System.Windows.Forms.TextBox
+    Public WithEvents txtKaiJoKPaKBN As System.Windows.Forms.TextBox
+    Public WithEvents cmdKaiJoKPaKBNHelp As System.Windows.Forms.Button
+    Public WithEvents txtYakanSKRiSU As System.Windows.Forms.TextBox
+    Public WithEvents cmdYakanSKRiSUHelp As System.Windows.Forms.Button
+    Public WithEvents cmbJSTKKyodoUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKaishoTGenUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblJSTKKyodoUM As System.Windows.Forms.Label
+    Public WithEvents lblKaishoTGenUM As System.Windows.Forms.Label
+    Public WithEvents cmbSSChiikiUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSSChiikiUM As System.Windows.Forms.Label
+    Public WithEvents lblSabisuHaichiUM As System.Windows.Forms.Label
+    Public WithEvents cmbKSSabisuKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblKSSabisuKBN As System.Windows.Forms.Label
+    Public WithEvents cmbYakinSUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbHRodoJKBN As System.Windows.Forms.ComboBox
+    Public WithEvents cmbDaikiboKBN As System.Windows.Forms.ComboBox
+    Public WithEvents cmbTecyakuJiseki As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKKKunrenUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblKKKunrenUM As System.Windows.Forms.Label
+    Public WithEvents lblHRodoJKBN As System.Windows.Forms.Label
+    Public WithEvents lblYakinSUM As System.Windows.Forms.Label
+    Public WithEvents cmbTanjikanRiyUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblDaikiboKBN As System.Windows.Forms.Label
+    Public WithEvents lblTanjikanRiyoUM As System.Windows.Forms.Label
+    Public WithEvents lblTecyakuJiseki As System.Windows.Forms.Label
+    Public WithEvents lblSuroTRKB As System.Windows.Forms.Label
+    Public WithEvents lblShisyoCD As System.Windows.Forms.Label
+    Public WithEvents txtShisyoCD As System.Windows.Forms.TextBox
+    Public WithEvents Label259 As System.Windows.Forms.Label
+    Public WithEvents cmbShiteikanrKBN As System.Windows.Forms.ComboBox
+    Public WithEvents txtSuroTRKBHelp As System.Windows.Forms.Button
+    Public WithEvents txtSuroTRKB As System.Windows.Forms.TextBox
+    Public WithEvents cmbKaishoTGenKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblKaishoTGenKBN As System.Windows.Forms.Label
+    Public WithEvents txtKangosiUMHelp As Button
+    Public WithEvents cmbSISTKKBN0612 As ComboBox
+    Public WithEvents cmbSISTKKBN1224 As ComboBox
+    Public WithEvents cmbSISTKKBN2436 As ComboBox
+    Public WithEvents lblSISTKKBN1224 As Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class NSAA2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents lblSISTKKBN0612 As System.Windows.Forms.Label
+    Public WithEvents lblSISTKKBN2436 As System.Windows.Forms.Label
+    Public WithEvents txtJyoukinKSKHUM As System.Windows.Forms.TextBox
+    Public WithEvents txtJyoukinKSKHUMHelp As System.Windows.Forms.Button
+    Public WithEvents lblJyoukinKSKHUM As System.Windows.Forms.Label
+    Public WithEvents cmbHKochiGKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblHKochiGKBN As System.Windows.Forms.Label
+    Public WithEvents cmbCKSidoinUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblCKSidoinUM As System.Windows.Forms.Label
+    Public WithEvents cmbSSUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSSUM As System.Windows.Forms.Label
+    Public WithEvents cmbYIryouJUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblYIryouJUM As System.Windows.Forms.Label
+    Public WithEvents cmbISyougaiUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblISyougaiUM As System.Windows.Forms.Label
+    Public WithEvents txtSabisuHaichiUMHelp As System.Windows.Forms.Button
+    Public WithEvents cmbSTSRNUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSTSRNUM As System.Windows.Forms.Label
+    Public WithEvents cmbCSSKyoutenUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblCSSKyoutenUM As System.Windows.Forms.Label
+    Public WithEvents lblSKSLackUM As System.Windows.Forms.Label
+    Public WithEvents cmbSKSLackUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSKSLackStYMD As System.Windows.Forms.Label
+    Public WithEvents lblSyokuinUM As System.Windows.Forms.Label
+    Public WithEvents cmbSyokuinUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSKetujyoStYMD As System.Windows.Forms.Label
+    Public WithEvents cmbSSSienUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSSSienUM As System.Windows.Forms.Label
+    Public WithEvents cmbSTAssUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSTAssUM As System.Windows.Forms.Label
+    Public WithEvents cmbJJidoinUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblJJidoinUM As System.Windows.Forms.Label
+    Public WithEvents txtSabisuHaichUM As System.Windows.Forms.TextBox
+    Public WithEvents lblJigyoHenkoYMD As System.Windows.Forms.Label
+    Public WithEvents cmbFKKaizenKsKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblFKKaizenKsKBN As System.Windows.Forms.Label
+    Public WithEvents lblFKKaizenKsUM As System.Windows.Forms.Label
+    Public WithEvents cmbFKKaizenKsUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbIryoKTSUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblIryoKTSUM As System.Windows.Forms.Label
+    Public WithEvents lblKSEYakanSTRiSU As System.Windows.Forms.Label
+    Public WithEvents cmbYSTK1KSTUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblYakanSTK1KSTUM As System.Windows.Forms.Label
+    Public WithEvents cmbHyokatenKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblHyokatenKBN As System.Windows.Forms.Label
+    Public WithEvents lblKyodoKSTRUM As System.Windows.Forms.Label
+    Public WithEvents lblPTUM As System.Windows.Forms.Label
+    Public WithEvents lblKSRTKBN As System.Windows.Forms.Label
+    Public WithEvents lblShuSSienSHUM As System.Windows.Forms.Label
+    Public WithEvents lblNKSienUM As System.Windows.Forms.Label
+End Class

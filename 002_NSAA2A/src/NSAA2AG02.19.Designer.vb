@@ -1,0 +1,51 @@
+Partial Class NSAA2AG02
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents lblKEKTUM As Label
+    Public WithEvents lblSWHUM As Label
+    Public WithEvents lblSroISTTeickSU As Label
+    Public WithEvents lblJHKMUM As Label
+    Public WithEvents cmbJHKMUM As ComboBox
+    Public WithEvents cmbSWHUM As ComboBox
+    Public WithEvents cmbKyodoKSTRUM As ComboBox
+    Public WithEvents cmbPTUM As ComboBox
+    Public WithEvents cmbKSRTKBN As ComboBox
+    Public WithEvents cmbShuSSienSHUM As ComboBox
+    Public WithEvents cmbNKSienUM As ComboBox
+    Public WithEvents cmbKEKTUM As ComboBox
+    Public WithEvents cmbBUUM As ComboBox
+    Public WithEvents lblBUUM As Label
+    Public WithEvents cmdSCGUMHelp As Button
+    Public WithEvents cmbCTKKSienUM As ComboBox
+    Public WithEvents lblCTKKSienUM As Label
+    Public WithEvents cmdKojinoTUMHelp As Button
+    Public WithEvents cmdSKosokuGUMHelp As Button
+    Public WithEvents lblSSSKansenTUM As Label
+    Public WithEvents cmbSSSKansenTUM As ComboBox
+    Public WithEvents lblGKeizokuGUM As Label
+    Public WithEvents cmbGKeizokuGUM As ComboBox
+    Public WithEvents lblCIkoIkoGUM As Label
+    Public WithEvents cmbCIkoIkoGUM As ComboBox
+    Public WithEvents lblEiyoKaizenUM As Label
+    Public WithEvents cmbEiyoKaizenUM As ComboBox
+    Public WithEvents lblJohoMGUM As Label
+    Public WithEvents cmbJohoMGUM As ComboBox
+    Public WithEvents txtKojinoTUM As TextBox
+    Public WithEvents lblKojinoTUM As Label
+    Public WithEvents txtSKosokuGUM As TextBox
+    Public WithEvents lblSKosokuGUM As Label
+    Public WithEvents lblGyakutaiGUM As Label
+    Public WithEvents cmbGyakutaiGUM As ComboBox
+    Public WithEvents lblCSKyotenTUM As Label
+    Public WithEvents cmbCSKyotenTUM As ComboBox
+    Public WithEvents lblIkoSienJS3UM As Label
+    Public WithEvents cmbIkoSienJS3UM As ComboBox
+    Public WithEvents lblChukakuJZTUM As Label
+    Public WithEvents cmbChukakuJZTUM As ComboBox
+    Public WithEvents lblSienKoGUM As Label
+    Public WithEvents cmbSienKoGUM As ComboBox
+    Public WithEvents lblMokuKochiTUM As Label
+    Public WithEvents cmbMokuKochiTUM As ComboBox
+    Public WithEvents lblNyuyokuSienUM As Label
+    Public WithEvents cmbNyuyokuSienUM As ComboBox
+End Class
