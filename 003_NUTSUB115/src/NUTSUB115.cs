@@ -124,6 +124,7 @@ namespace NUTSUB115
                     }
                 }
 
+                m_objADOCn.BeginTrans();
                 while (!rsWork.EOF)
                 {
                     // S1000_AUTONO is converted to an integer and used as the key in the UPDATE,
@@ -214,12 +215,13 @@ namespace NUTSUB115
                     }
                     rsWork.MoveNext();
                 }
+                m_objADOCn.CommitTrans();
                 rsWork.Close();
                 rsWork = null;
             }
             catch (Exception ex)
             {
-                // RollbackTrans is called although no BeginTrans appears in this method.
+                // The updates run in one transaction, so an error leaves no row half updated.
                 m_objADOCn.RollbackTrans();
                 m_objADOCn.Close();
                 WriteErrLog("異常終了：" + ex.Message + "\r\n" + "再インストールを行ってください。");
