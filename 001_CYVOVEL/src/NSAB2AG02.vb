@@ -259,7 +259,7 @@ Partial Friend Class NSAB2AG02
     ''' This file name is passed exactly as written and starts with "cmb", unlike the "txt" names
     ''' above. It has to match the help file under that same name.
     ''' </summary>
-    Private Sub cmdKksktsUMHelp_Click(sender As Object, e As EventArgs) Handles cmdKksktsUMHelp.Click
+    Private Sub cmdKksktsUMHelp_Click(sender As Object, e As EventArgs) Handles KksktsHelpButton.Click
 
         Call gMELVEDEX_GamenHelp_Click(Me, g_strGamenExe, g_strGamenID_2, "cmbKksktsUM.txt")
 

@@ -197,7 +197,7 @@ Module NSAB2AP00
                 Return 1
 
             Case g_strGamenID_2
-                strTseiKBN = ctlGamen.Controls.Find("TseiCategoryComboBox", True)(0).text
+                strTseiKBN = ctlGamen.Controls.Find("cmbTseiKBN", True)(0).text
                 ' When the category text starts with "3", the check is cancelled and strChkYMD is
                 ' left as the caller passed it.
                 If Mid(strTseiKBN, 1, 1) = "3" Then

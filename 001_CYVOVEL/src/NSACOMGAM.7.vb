@@ -279,7 +279,7 @@ PROC_EXIT:
             Case "03"
                 '日付時フォーマット
             Case "04"
-                blnAryE = gMELVEDEX_GcDate_Number_Convert(ctlItem_2, strMojiItem)
+                blnAryE = gMELVEDEX_GcDate_AD_Convert(ctlItem_2, strMojiItem)
 
                 If strChkItemDT_2 = strMojiItem Then
                 Else

@@ -495,4 +495,118 @@ Partial Module NSACOMGAM
 	End Function
 
 
+	'------------------------------------------------------------------------------------------------------------------
+	'GcDate・GcMask・GcNumber必須チェック
+	'gcd        : 日付・マスク・数値コントロール
+	'intIndex   : g_ary**のインデックス
+	'strEssenSeq: 必須チェックシーケンス
+	'return     : True = ＯＫ
+	'            False = NG
+	'------------------------------------------------------------------------------------------------------------------
+	Public Function gMELVEDEX_GcDate_Essential_Check(ByVal gcd As Object, ByVal intIndex As Integer, ByVal strEssenSeq As String) As Boolean
+		' An empty date reads as its blank, e.g. "__ __年__月__日": it holds no digit.
+		Return gMELVEDEX_GcEssential_Check(Not (gcd.Text Like "*#*"), intIndex, strEssenSeq)
+	End Function
+
+	Public Function gMELVEDEX_GcMask_Essential_Check(ByVal gcd As Object, ByVal intIndex As Integer, ByVal strEssenSeq As String) As Boolean
+		' An empty mask reads as its blank, e.g. "〒___-____": it holds no digit.
+		Return gMELVEDEX_GcEssential_Check(Not (gcd.Text Like "*#*"), intIndex, strEssenSeq)
+	End Function
+
+	Public Function gMELVEDEX_GcNumber_Essential_Check(ByVal gcd As Object, ByVal intIndex As Integer, ByVal strEssenSeq As String) As Boolean
+		Return gMELVEDEX_GcEssential_Check(Len(gcd.Text) = 0, intIndex, strEssenSeq)
+	End Function
+
+	' Same rule as the text box and combo box checks: sequence n requires the item when
+	' ESSENTIALn is "1" (ESSENTIAL5 compares with "5"); "0" and unlisted codes require nothing.
+	Private Function gMELVEDEX_GcEssential_Check(ByVal blnEmpty As Boolean, ByVal intIndex As Integer, ByVal strEssenSeq As String) As Boolean
+		Select Case strEssenSeq
+			Case "1" : Return Not (blnEmpty And ScreenItems(intIndex).strEssential1 = "1")
+			Case "2" : Return Not (blnEmpty And ScreenItems(intIndex).strEssential2 = "1")
+			Case "3" : Return Not (blnEmpty And ScreenItems(intIndex).strEssential3 = "1")
+			Case "4" : Return Not (blnEmpty And ScreenItems(intIndex).strEssential4 = "1")
+			Case "5" : Return Not (blnEmpty And ScreenItems(intIndex).strEssential5 = "5")
+		End Select
+		Return True
+	End Function
+
+	'------------------------------------------------------------------------------------------------------------------
+	'GcMaskチェック
+	'gcmMask    : マスク
+	'intIndex   : g_ary**のインデックス
+	'return     : True = ＯＫ
+	'            False = NG
+	'------------------------------------------------------------------------------------------------------------------
+	Public Function gMELVEDEX_GcMask_Check(ByVal gcmMask As Object, ByVal intIndex As Integer) As Boolean
+		Select Case CStr(ScreenItems(intIndex).strFormat)
+			Case "80"        '電話番号
+				Return gMELVEDEX_TelNo_Check(gcmMask.Text)
+			Case "81"        '郵便番号
+				Return gMELVEDEX_YuubinNo_Check(gcmMask.Text)
+		End Select
+		Return True
+	End Function
+
+	'------------------------------------------------------------------------------------------------------------------
+	'GcNumberチェック
+	'gcmNumber  : 数値
+	'intIndex   : g_ary**のインデックス
+	'return     : True = ＯＫ
+	'            False = NG
+	'------------------------------------------------------------------------------------------------------------------
+	Public Function gMELVEDEX_GcNumber_Check(ByVal gcmNumber As Object, ByVal intIndex As Integer) As Boolean
+		' Blank input passes; the required check is done elsewhere.
+		If gcmNumber.Text = "" Then Return True
+		If Not IsNumeric(gcmNumber.Text) Then Return False
+		Select Case CStr(ScreenItems(intIndex).strFormat)
+			Case "20"        '整数
+				Return gMELVEDEX_Numeric_0_Check(gcmNumber.Text)
+			Case "21"        '小数1桁
+				Return gMELVEDEX_Numeric_1_Check(gcmNumber.Text)
+			Case "22"        '小数2桁
+				Return gMELVEDEX_Numeric_2_Check(gcmNumber.Text)
+			Case "23"        '小数3桁
+				Return gMELVEDEX_Numeric_3_Check(gcmNumber.Text)
+			Case "24"        '小数4桁
+				Return gMELVEDEX_Numeric_4_Check(gcmNumber.Text)
+		End Select
+		Return True
+	End Function
+
+	'------------------------------------------------------------------------------------------------------------------
+	'GcDate西暦変換
+	'ctl        : 元号日付
+	'strOut     : 西暦 yyyyMMdd（年月のみの書式は yyyyMM）
+	'return     : True = ＯＫ
+	'            False = NG
+	'------------------------------------------------------------------------------------------------------------------
+	Public Function gMELVEDEX_GcDate_AD_Convert(ByVal ctl As Control, ByRef strOut As String) As Boolean
+		On Error GoTo LBL_ERR
+		strOut = ""
+		If InStr(ctl.Text, "日") > 0 Then
+			strOut = Format(CDate(ctl.Text), "yyyyMMdd")
+		Else
+			' "令和 05年04月" and "令和 05年04月 12": the era, year and month are the first nine
+			' characters.
+			strOut = Format(CDate(Mid(ctl.Text, 1, 9) & "01日"), "yyyyMM")
+		End If
+		Return True
+LBL_ERR:
+		Return False
+	End Function
+
+	'------------------------------------------------------------------------------------------------------------------
+	'GcMask数字変換
+	'ctl        : マスク（郵便番号・電話番号）
+	'strOut     : 数字のみ（"〒123-4567" は "1234567"）
+	'return     : True = ＯＫ
+	'------------------------------------------------------------------------------------------------------------------
+	Public Function gMELVEDEX_GcDate_Number_Convert(ByVal ctl As Control, ByRef strOut As String) As Boolean
+		strOut = ""
+		For Each chrOne As Char In ctl.Text
+			If chrOne Like "#" Then strOut &= chrOne
+		Next
+		Return True
+	End Function
+
 End Module
