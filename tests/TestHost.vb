@@ -1,0 +1,67 @@
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Test helpers: fresh seeded databases (db/make-db.sh) served through ODBCINI, the notepad
+' stand-in on PATH, and the forms driven as their programs' Main shows them.
+Module TestHost
+    Public ReadOnly RepoDir As String = FindRepoDir()
+    Public ReadOnly DbDir As String = Path.Combine(Path.GetTempPath(), "nsa-tests")
+
+    Private Function FindRepoDir() As String
+        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(strDir, "db", "make-db.sh"))
+            strDir = Path.GetDirectoryName(strDir.TrimEnd("/"c))
+        Loop
+        Return strDir
+    End Function
+
+    Public Function RunProcess(ByVal strFile As String, ByVal strArgs As String, ByVal strWorkDir As String) As Integer
+        Dim psi As New ProcessStartInfo(strFile, strArgs) With {.UseShellExecute = False, .WorkingDirectory = strWorkDir}
+        Using p As Process = Process.Start(psi)
+            p.WaitForExit()
+            Return p.ExitCode
+        End Using
+    End Function
+
+    ' Makes both databases anew and points the DSNs, and Shell's PATH, at this machine's copies.
+    Public Sub ResetDatabases()
+        Assert.Equal(0, RunProcess("bash", """" & Path.Combine(RepoDir, "db", "make-db.sh") & """ """ & DbDir & """", RepoDir))
+        Environment.SetEnvironmentVariable("ODBCINI", Path.Combine(DbDir, "odbc.ini"))
+        Dim strNotepad As String = Path.Combine(RepoDir, "stubs", "Notepad", "bin", "Debug", "net48")
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(strNotepad) Then
+            Environment.SetEnvironmentVariable("PATH", strNotepad & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+    End Sub
+
+    ' Runs SQL on a database file with the sqlite3 CLI and returns its output lines.
+    Public Function Sql(ByVal strDb As String, ByVal strSql As String) As String()
+        Dim psi As New ProcessStartInfo("sqlite3", """" & Path.Combine(DbDir, strDb & ".mdb") & """ """ & strSql & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p As Process = Process.Start(psi)
+            Dim strOut As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return strOut.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        End Using
+    End Function
+
+    ' Shows a form as Main does, letting its Load and Shown handlers run.
+    Public Sub ShowForm(ByVal frm As Form)
+        frm.Show()
+        DoEvents()
+    End Sub
+
+    Public Sub DoEvents()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' Moves the focus into a control and out again, as a person leaving the field does.
+    Public Sub Leave(ByVal ctl As Control, ByVal ctlNext As Control)
+        ctl.Focus()
+        DoEvents()
+        ctlNext.Focus()
+        DoEvents()
+    End Sub
+End Module
