@@ -34,6 +34,33 @@ Module TestHost
         End If
     End Sub
 
+    ' The text viewers (notepad stand-in under mono) started on the given help file.
+    Public Function Viewers(ByVal strHelpFile As String) As Process()
+        Return (From strDir In Directory.GetDirectories("/proc")
+                Where IsNumeric(Path.GetFileName(strDir)) AndAlso File.Exists(Path.Combine(strDir, "cmdline"))
+                Let strCmd = ReadCmdLine(strDir)
+                Where strCmd.Contains("notepad.exe") AndAlso strCmd.Contains(strHelpFile)
+                Select Process.GetProcessById(CInt(Path.GetFileName(strDir)))).ToArray()
+    End Function
+
+    Private Function ReadCmdLine(ByVal strDir As String) As String
+        Try
+            Return File.ReadAllText(Path.Combine(strDir, "cmdline"))
+        Catch ex As IOException
+            Return ""
+        End Try
+    End Function
+
+    ' Starts as the program's Main does, in a fresh process: the screen items of an earlier
+    ' form are gone, the arguments are read and the culture set.
+    Public Sub StartAs(ParamArray aryArgs() As String)
+        If Not blnReset Then ResetDatabases()
+        blnReset = True
+        ScreenItems.Clear()
+        Assert.True(gMELVEDEX_Main_Proc(aryArgs, 0, ""))
+    End Sub
+    Private blnReset As Boolean
+
     ' Runs SQL on a database file with the sqlite3 CLI and returns its output lines.
     Public Function Sql(ByVal strDb As String, ByVal strSql As String) As String()
         Dim psi As New ProcessStartInfo("sqlite3", """" & Path.Combine(DbDir, strDb & ".mdb") & """ """ & strSql & """") With {
@@ -50,6 +77,10 @@ Module TestHost
         frm.Show()
         DoEvents()
     End Sub
+
+    Public Function Ctl(ByVal frm As Form, ByVal strName As String) As Control
+        Return frm.Controls.Find(strName, True)(0)
+    End Function
 
     Public Sub DoEvents()
         For i As Integer = 1 To 5
