@@ -103,6 +103,7 @@ namespace NUTSUB115
 
             try
             {
+                m_objADOCn.BeginTrans();
                 strSQL = "SELECT S1000_AUTONO, S1000_GAMENEXE, S1000_GAMENID, S1000_DBDATA ";
                 strSQL += "FROM S1000_DBDATATBL ";
                 strSQL += "WHERE S1000_GAMENEXE = 'NSAA1A' OR S1000_GAMENEXE = 'NSAA2A'";
@@ -124,7 +125,6 @@ namespace NUTSUB115
                     }
                 }
 
-                m_objADOCn.BeginTrans();
                 while (!rsWork.EOF)
                 {
                     // S1000_AUTONO is converted to an integer and used as the key in the UPDATE,
