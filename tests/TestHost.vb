@@ -6,7 +6,7 @@ Imports System.IO
 ' stand-in on PATH, and the forms driven as their programs' Main shows them.
 Module TestHost
     Public ReadOnly RepoDir As String = FindRepoDir()
-    Public ReadOnly DbDir As String = Path.Combine(Path.GetTempPath(), "nsa-tests")
+    Public ReadOnly DbDir As String = Path.Combine(Path.GetTempPath(), "nsa-tests-" & Process.GetCurrentProcess().Id)
 
     Private Function FindRepoDir() As String
         Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory

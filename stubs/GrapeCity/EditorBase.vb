@@ -34,8 +34,13 @@ Public MustInherit Class EditorBase
 
     Protected Overrides Sub OnEnter(e As EventArgs)
         MyBase.OnEnter(e)
-        SelectAll()
+        If IsBlank() Then MyBase.Text = "" Else SelectAll()
     End Sub
+
+    ''' <summary>True when nothing is entered: the blank pattern is then cleared for typing.</summary>
+    Protected Overridable Function IsBlank() As Boolean
+        Return False
+    End Function
 
     ' What was typed becomes the value first, so the form's LostFocus handler sees it.
     Protected Overrides Sub OnLostFocus(e As EventArgs)

@@ -32,6 +32,10 @@ Public Class GcDateTime
         End Set
     End Property
 
+    Protected Overrides Function IsBlank() As Boolean
+        Return Not _value.HasValue AndAlso Not (MyBase.Text Like "*#*")
+    End Function
+
     Private Shared Function MakeWareki() As CultureInfo
         Dim culture As New CultureInfo("ja-JP", False)
         culture.DateTimeFormat.Calendar = New JapaneseCalendar()
