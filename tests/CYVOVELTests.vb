@@ -99,6 +99,13 @@ Public Class CYVOVELTests
         Dim intAutoNo As Integer = CInt(Sql("N_SEntryDtDB", "select max(S1000_AUTONO) from S1000_DBDATATBL")(0))
         Assert.Equal("令和 11年03月31日", Field(intAutoNo, "CYVOVEL", "0020", "gcdSiteiShuYMD"))
         Assert.Equal("63:放課後等デイサービス", Field(intAutoNo, "CYVOVEL", "0020", "cmbSVSCd"))
+
+        StartAs("U0001", "0020", CStr(intAutoNo), "1")
+        frm = New NSAB2AG02
+        ShowForm(frm)
+        Assert.Equal("令和 11年03月31日", frm.gcdSiteiShuYMD.Text)
+        Assert.Equal("63:放課後等デイサービス", frm.cmbSVSCd.Text)
+        frm.cmdEnd.PerformClick()
     End Sub
 
     <Fact>
