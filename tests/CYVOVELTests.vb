@@ -3,28 +3,6 @@ Imports System.IO
 ' Jobs 1-4 of CYVOVEL, through its forms and NSACOMGAM as its Main joins them.
 Public Class CYVOVELTests
 
-
-    ' Fills the items a basic-info record can't do without and saves it with 実行.
-    Friend Shared Function SaveBasicRecord(ByVal frm As Form, ByVal strJGSNo As String) As Integer
-        ShowForm(frm)
-        Ctl(frm, "txtJGSNo").Text = strJGSNo
-        CType(Ctl(frm, "cmbIdouKBN"), ComboBox).SelectedIndex = 0
-        Ctl(frm, "gcdIdouYMD").Text = "2023/04/01"
-        Ctl(frm, "txtMeisyoKjS").Text = "あおば園"
-        Ctl(frm, "gcmYubinNoS").Text = "1234567"
-        CType(Ctl(frm, "cmdExec"), Button).PerformClick()
-        DoEvents()
-        Assert.True(frm.IsDisposed)
-        Return CInt(Sql("N_SEntryDtDB", "select max(S1000_AUTONO) from S1000_DBDATATBL")(0))
-    End Function
-
-    Friend Shared Function Field(ByVal intAutoNo As Integer, ByVal strExe As String, ByVal strId As String, ByVal strItem As String) As String
-        Dim intSeq As Integer = Sql("N_SEntryDB", "select S9110_OUTSEQ from S9110_CSVOUTSEQTBL where S9110_GAMENEXE='" & strExe &
-                                    "' and S9110_GAMENID='" & strId & "' and S9110_GAMENITEMNM='" & strItem & "'")(0)
-        Dim strData As String = String.Join(vbLf, Sql("N_SEntryDtDB", "select S1000_DBDATA from S1000_DBDATATBL where S1000_AUTONO=" & intAutoNo))
-        Return strData.Split(vbTab)(intSeq - 1)
-    End Function
-
     <Fact>
     Public Sub MenuChoiceOpensThatScreen()
         StartAs("U0001", "MENU")
@@ -96,7 +74,7 @@ Public Class CYVOVELTests
         frm.gcdSiteiShuYMD.Text = "2029/03/31"
         frm.cmdExec.PerformClick()
         Assert.True(frm.IsDisposed)
-        Dim intAutoNo As Integer = CInt(Sql("N_SEntryDtDB", "select max(S1000_AUTONO) from S1000_DBDATATBL")(0))
+        Dim intAutoNo As Integer = LastAutoNo()
         Assert.Equal("令和 11年03月31日", Field(intAutoNo, "CYVOVEL", "0020", "gcdSiteiShuYMD"))
         Assert.Equal("63:放課後等デイサービス", Field(intAutoNo, "CYVOVEL", "0020", "cmbSVSCd"))
 
@@ -133,10 +111,7 @@ Public Class CYVOVELTests
         ShowForm(frm)
         frm.tabView.SelectedTab = frm.KksktsHelpButton.Parent
         frm.KksktsHelpButton.PerformClick()
-        Threading.Thread.Sleep(1500)
-        Dim aryViewers As Process() = Viewers("CYVOVEL_0020_cmbKksktsUM.txt")
-        Assert.Single(aryViewers)
-        aryViewers(0).Kill()
+        AssertViewerOpened("CYVOVEL_0020_cmbKksktsUM.txt")
         frm.Close()
     End Sub
 End Class

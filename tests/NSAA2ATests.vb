@@ -4,9 +4,9 @@ Public Class NSAA2ATests
     <Fact>
     Public Sub BasicInfoIsSavedReloadedAndUpdated()
         StartAs("U0001", NSAA2A.NSAA2AP00.g_strGamenID_1, "0", "0")
-        Dim intAutoNo As Integer = CYVOVELTests.SaveBasicRecord(New NSAA2A.NSAA2AG01, "2222222222")
+        Dim intAutoNo As Integer = SaveBasicRecord(New NSAA2A.NSAA2AG01, "2222222222")
         Assert.Equal({"NSAA2A|0010"}, Sql("N_SEntryDtDB", "select S1000_GAMENEXE, S1000_GAMENID from S1000_DBDATATBL where S1000_AUTONO=" & intAutoNo))
-        Assert.Equal("2222222222", CYVOVELTests.Field(intAutoNo, "NSAA2A", "0010", "txtJGSNo"))
+        Assert.Equal("2222222222", Field(intAutoNo, "NSAA2A", "0010", "txtJGSNo"))
 
         StartAs("U0001", "0010", CStr(intAutoNo), "1")
         Dim frm As New NSAA2A.NSAA2AG01
@@ -16,7 +16,7 @@ Public Class NSAA2ATests
         frm.txtMeisyoKjS.Text = "ひかり作業所"
         frm.cmdExec.PerformClick()
         Assert.True(frm.IsDisposed)
-        Assert.Equal("ひかり作業所", CYVOVELTests.Field(intAutoNo, "NSAA2A", "0010", "txtMeisyoKjS"))
+        Assert.Equal("ひかり作業所", Field(intAutoNo, "NSAA2A", "0010", "txtMeisyoKjS"))
     End Sub
 
     <Fact>
@@ -31,14 +31,11 @@ Public Class NSAA2ATests
         frm.cmbJSSK1KUM.SelectedIndex = 0
         frm.tabView.SelectedTab = frm.cmdTeiinKBNHelp.Parent
         frm.cmdTeiinKBNHelp.PerformClick()
-        Threading.Thread.Sleep(1500)
-        Dim aryViewers As Process() = Viewers("NSAA2A_0020_txtTeiinKBN.txt")
-        Assert.Single(aryViewers)
-        aryViewers(0).Kill()
+        AssertViewerOpened("NSAA2A_0020_txtTeiinKBN.txt")
         frm.cmdExec.PerformClick()
         Assert.True(frm.IsDisposed)
-        Dim intAutoNo As Integer = CInt(Sql("N_SEntryDtDB", "select max(S1000_AUTONO) from S1000_DBDATATBL")(0))
-        Assert.Equal("1:あり", CYVOVELTests.Field(intAutoNo, "NSAA2A", "0020", "cmbJSSK1KUM"))
+        Dim intAutoNo As Integer = LastAutoNo()
+        Assert.Equal("1:あり", Field(intAutoNo, "NSAA2A", "0020", "cmbJSSK1KUM"))
 
         StartAs("U0001", "0020", CStr(intAutoNo), "1")
         frm = New NSAA2A.NSAA2AG02
@@ -48,6 +45,6 @@ Public Class NSAA2ATests
         frm.cmbSVSCd.Text = "46:就労継続支援Ｂ型"
         frm.cmdExec.PerformClick()
         Assert.True(frm.IsDisposed)
-        Assert.Equal("46:就労継続支援Ｂ型", CYVOVELTests.Field(intAutoNo, "NSAA2A", "0020", "cmbSVSCd"))
+        Assert.Equal("46:就労継続支援Ｂ型", Field(intAutoNo, "NSAA2A", "0020", "cmbSVSCd"))
     End Sub
 End Class

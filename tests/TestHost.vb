@@ -34,8 +34,16 @@ Module TestHost
         End If
     End Sub
 
+    ' One text viewer was started on the help file; it is closed again.
+    Public Sub AssertViewerOpened(ByVal strHelpFile As String)
+        Threading.Thread.Sleep(1500)
+        Dim aryViewers As Process() = Viewers(strHelpFile)
+        Assert.Single(aryViewers)
+        aryViewers(0).Kill()
+    End Sub
+
     ' The text viewers (notepad stand-in under mono) started on the given help file.
-    Public Function Viewers(ByVal strHelpFile As String) As Process()
+    Private Function Viewers(ByVal strHelpFile As String) As Process()
         Return (From strDir In Directory.GetDirectories("/proc")
                 Where IsNumeric(Path.GetFileName(strDir)) AndAlso File.Exists(Path.Combine(strDir, "cmdline"))
                 Let strCmd = ReadCmdLine(strDir)
@@ -70,6 +78,32 @@ Module TestHost
             p.WaitForExit()
             Return strOut.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         End Using
+    End Function
+
+    ' Fills the items a basic-info record can't do without and saves it with 実行.
+    Public Function SaveBasicRecord(ByVal frm As Form, ByVal strJGSNo As String) As Integer
+        ShowForm(frm)
+        Ctl(frm, "txtJGSNo").Text = strJGSNo
+        CType(Ctl(frm, "cmbIdouKBN"), ComboBox).SelectedIndex = 0
+        Ctl(frm, "gcdIdouYMD").Text = "2023/04/01"
+        Ctl(frm, "txtMeisyoKjS").Text = "あおば園"
+        Ctl(frm, "gcmYubinNoS").Text = "1234567"
+        CType(Ctl(frm, "cmdExec"), Button).PerformClick()
+        DoEvents()
+        Assert.True(frm.IsDisposed)
+        Return LastAutoNo()
+    End Function
+
+    Public Function Field(ByVal intAutoNo As Integer, ByVal strExe As String, ByVal strId As String, ByVal strItem As String) As String
+        Dim intSeq As Integer = Sql("N_SEntryDB", "select S9110_OUTSEQ from S9110_CSVOUTSEQTBL where S9110_GAMENEXE='" & strExe &
+                                    "' and S9110_GAMENID='" & strId & "' and S9110_GAMENITEMNM='" & strItem & "'")(0)
+        Dim strData As String = String.Join(vbLf, Sql("N_SEntryDtDB", "select S1000_DBDATA from S1000_DBDATATBL where S1000_AUTONO=" & intAutoNo))
+        Return strData.Split(vbTab)(intSeq - 1)
+    End Function
+
+    ' The number of the record saved last.
+    Public Function LastAutoNo() As Integer
+        Return CInt(Sql("N_SEntryDtDB", "select max(S1000_AUTONO) from S1000_DBDATATBL")(0))
     End Function
 
     ' Shows a form as Main does, letting its Load and Shown handlers run.
