@@ -38,7 +38,7 @@ Public Class CYVOVELTests
         ShowForm(frm)
         Assert.Equal("1111111111", frm.txtJGSNo.Text)
         Assert.Equal("令和 05年04月 01", frm.gcdIdouYMD.Text)
-        Assert.Equal("あおば園", frm.txtMeisyoKjS.Text)
+        Assert.Equal("福祉会", frm.txtMeisyoKjS.Text)
         frm.cmdEnd.PerformClick()
         Assert.Equal({"0"}, Sql("N_SEntryDtDB", "select S1000_HAITAFLG from S1000_DBDATATBL where S1000_AUTONO=" & intAutoNo))
 

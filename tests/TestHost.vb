@@ -86,7 +86,10 @@ Module TestHost
         Ctl(frm, "txtJGSNo").Text = strJGSNo
         CType(Ctl(frm, "cmbIdouKBN"), ComboBox).SelectedIndex = 0
         Ctl(frm, "gcdIdouYMD").Text = "2023/04/01"
-        Ctl(frm, "txtMeisyoKjS").Text = "あおば園"
+        ' The kanji name is typed with its box focused, when the IME gives its kana box a reading.
+        Ctl(frm, "txtMeisyoKjS").Focus()
+        DoEvents()
+        Ctl(frm, "txtMeisyoKjS").Text = "福祉会"
         Ctl(frm, "gcmYubinNoS").Text = "1234567"
         CType(Ctl(frm, "cmdExec"), Button).PerformClick()
         DoEvents()

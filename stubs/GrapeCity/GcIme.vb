@@ -1,7 +1,10 @@
 ' Stand-in for the InputMan control library (GrapeCity.Win.Editors): GcIme, a component that gives
-' the reading of what is typed in a kanji box to its kana box. No IME runs here, so the reading is
-' the typed text itself, converted by the output mode with StrConv (Katakana, Hiragana, or
-' FullWidth); text the program sets in the kanji box is not copied.
+' the reading of what is typed in a kanji box to its kana box. No IME runs here, so a reading is
+' known only when kana alone are typed: the kana themselves. The forms' kana boxes take half-width
+' katakana (ImeMode KatakanaHalf, checked as ｱ-ﾝ, ﾞ, ﾟ and spaces), so the reading is given so,
+' whatever the output mode, and only when all of it fits that class. Anything else typed (kanji,
+' small kana, ー) has no known reading: the kana box is left to what the person types there.
+' Text the program sets in the kanji box is not copied.
 
 Public Class GcIme
     Inherits Component
@@ -17,7 +20,8 @@ Public Class GcIme
     Private Sub CopyReading(sender As Object, e As EventArgs)
         Dim box = DirectCast(sender, Control), output = outputs(box)
         If Not box.Focused OrElse output Is Nothing OrElse output.Box Is Nothing Then Return
-        output.Box.Text = StrConv(box.Text, {VbStrConv.Katakana, VbStrConv.Hiragana, VbStrConv.Wide}(output.Mode))
+        Dim reading = StrConv(box.Text, VbStrConv.Katakana Or VbStrConv.Narrow)
+        If Regex.IsMatch(reading, "^[ｱ-ﾟ ]*$") Then output.Box.Text = reading
     End Sub
 End Class
 

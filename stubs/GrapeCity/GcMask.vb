@@ -3,7 +3,8 @@
 ' holds digit places (\D, \D{n}, \D{min,max}) and literals (any other character; \x is x). A place
 ' shows its digits padded with "_" to its least length, so an empty postal code reads "〒___-____".
 ' Text that is set or typed fills the places in order: a place takes digits up to its greatest
-' length and stops at the next literal; other characters are dropped.
+' length and stops at the next literal; other characters are dropped. Entering a mask with no
+' digit clears its blank pattern, so the digits typed fill it from its first place.
 
 Public Class GcMask
     Inherits EditorBase
@@ -13,6 +14,10 @@ Public Class GcMask
     End Sub
 
     Public ReadOnly Property Fields As New MaskFieldCollection(Me)
+
+    Protected Overrides Function IsBlank() As Boolean
+        Return Not (MyBase.Text Like "*#*")
+    End Function
 
     Protected Overrides Function ShownText() As String
         If Fields Is Nothing Then Return ""
