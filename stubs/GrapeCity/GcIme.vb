@@ -25,13 +25,11 @@ Public Class GcIme
     End Sub
 End Class
 
-''' <summary>The box that gets a reading, and its mode.</summary>
+''' <summary>The box that gets a reading; the mode and flag the forms give are not needed here.</summary>
 Public Class ReadingStringOutput
     Public ReadOnly Property Box As Control
-    Public ReadOnly Property Mode As ReadingStringOutputMode
-    Public ReadOnly Property Flag As Boolean
 
     Public Sub New(box As Control, mode As ReadingStringOutputMode, Optional flag As Boolean = True)
-        Me.Box = box : Me.Mode = mode : Me.Flag = flag
+        Me.Box = box
     End Sub
 End Class
