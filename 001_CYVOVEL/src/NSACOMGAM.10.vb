@@ -1063,8 +1063,8 @@ LBL_ERR:
         End If
 
         '後ろ4桁　半角英数字（大文字）
-        strTmp = "0[1-9][A-HJ-NPR-Z0-9]{4}$"                   '全ての文字をチェック
-        ' Only the end of the text is anchored. The last six characters must be 0, a digit from 1
+        strTmp = "^0[1-9][A-HJ-NPR-Z0-9]{4}$"                   '全ての文字をチェック
+        ' Both ends of the text are anchored. The six characters must be 0, a digit from 1
         ' to 9, then four digits or uppercase letters other than I, O and Q. Example: "01AB12"
         ' passes and "00AB12" fails.
         gr = New System.Text.RegularExpressions.Regex(strTmp)
