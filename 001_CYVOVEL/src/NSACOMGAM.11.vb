@@ -72,7 +72,10 @@ Partial Module NSACOMGAM
                 ' combo follows the row order the query returns.
                 If strGAMENITEMNM <> rs.Fields(0).Value Then
                     'ComboBoxはオブジェクト配列で返されてくるので、最初のオブジェクトを特定する
-                    objFindControl = ctlGamen.Controls.Find(rs.Fields(0).Value, True)(0)   '項目名と一致する最初のコントロールを取得
+                    objFindControl = Nothing
+                    If ctlGamen.Controls.Find(rs.Fields(0).Value, True).Length > 0 Then
+                        objFindControl = ctlGamen.Controls.Find(rs.Fields(0).Value, True)(0)   '項目名と一致する最初のコントロールを取得
+                    End If
                     ' End stops the whole application, not only this function, so a table row
                     ' naming a control absent from the form ends the program after the message.
                     If objFindControl Is Nothing Then
@@ -91,6 +94,7 @@ Partial Module NSACOMGAM
             Next
         End If
 
+        rs.Close()
         gMELVEDEX_ComboShown = True
         Exit Function
 
@@ -100,6 +104,9 @@ gMELVEDEX_ComboShown_Err:
         intErrCode = Err.Number
         strErrMsg = "gMELVEDEX_ComboShown関数=" & Err.Description
         gMELVEDEX_ComboShown = False
+        If rs IsNot Nothing AndAlso rs.State = ADODB.ObjectStateEnum.adStateOpen Then
+            rs.Close()
+        End If
         Exit Function
 
     End Function
@@ -141,7 +148,10 @@ gMELVEDEX_ComboShown_Err:
         Else
             For i = 0 To ScreenItems.Count - 1
                 '****本来はController指定でControls.Findするべきだが、ctlGamen.Controlsの検索だと名前だけでは見つからない
-                objFindControl = ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True)(0)   '項目名と一致する最初のコントロールを取得
+                objFindControl = Nothing
+                If ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True).Length > 0 Then
+                    objFindControl = ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True)(0)   '項目名と一致する最初のコントロールを取得
+                End If
 
                 If objFindControl Is Nothing Then
                     MsgBox("IME、入力可能桁数の設定で画面項目テーブルの項目名（" & ScreenItems(i).strGamenItemNm & "）が画面に存在しません。" & vbCrLf &
@@ -163,6 +173,8 @@ gMELVEDEX_ComboShown_Err:
                         blnRet = gMELVEDEX_ItemShown_GcMask(objFindControl, i, intErrCode, strErrMsg)
                     Case "06" 'グレイシア数値
                         blnRet = gMELVEDEX_ItemShown_GcNumber(objFindControl, i, intErrCode, strErrMsg)
+                    Case Else
+                        blnRet = True
                 End Select
                 ' Stops at the first item whose helper fails. Later items keep their designer
                 ' settings, and intErrCode and strErrMsg are the ones the helper set.
@@ -235,7 +247,10 @@ gMELVEDEX_ItemShown_Err:
         Else
             For i = 0 To ScreenItems.Count - 1
                 'ctlGamen.Controlsの検索だと名前だけでは見つからない
-                objFindControl = ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True)(0)
+                objFindControl = Nothing
+                If ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True).Length > 0 Then
+                    objFindControl = ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True)(0)
+                End If
                 If objFindControl Is Nothing Then
                     MsgBox("ポップアップ情報（HELP情報）の設定で画面項目テーブルの項目名（" & ScreenItems(i).strGamenItemNm & "）が画面に存在しません。" & vbCrLf &
                     vbCrLf & "処理を終了します。", MsgBoxStyle.Critical, "障害者総合支援エントリー機能")
@@ -295,6 +310,9 @@ gMELVEDEX_toolTipShown_Err:
         intErrCode = Err.Number
         strErrMsg = "gMELVEDEX_toolTipShown関数=" & Err.Description
         gMELVEDEX_toolTipShown = False
+        If rs IsNot Nothing AndAlso rs.State = ADODB.ObjectStateEnum.adStateOpen Then
+            rs.Close()
+        End If
         Exit Function
 
     End Function

@@ -162,6 +162,7 @@ End Class
 Public Class Recordset
     Friend Rows As New List(Of Object())
     Friend Position As Integer
+    Private m_blnOpen As Boolean
     Public ReadOnly Property Fields As New Fields
 
     ' Source is SQL text or a Command (its parameters bound in order to the ? marks).
@@ -193,7 +194,14 @@ Public Class Recordset
             End While
         End Using
         Position = 0
+        m_blnOpen = True
     End Sub
+
+    Public ReadOnly Property State As Integer
+        Get
+            Return If(m_blnOpen, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
+        End Get
+    End Property
 
     Public ReadOnly Property RecordCount As Integer
         Get
@@ -214,5 +222,6 @@ Public Class Recordset
 
     Public Sub Close()
         Rows.Clear()
+        m_blnOpen = False
     End Sub
 End Class
