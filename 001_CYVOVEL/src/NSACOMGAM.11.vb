@@ -500,8 +500,8 @@ gMELVEDEX_ItemShown_GcDate_Err:
 
         On Error GoTo gMELVEDEX_ItemShown_GcMask_Err
 
-        ' As in gMELVEDEX_ItemShown_GcDate, any control that is not Nothing passes.
-        If TypeOf cFindControl IsNot Control Then
+        ' Only a GcMask passes, as its Fields are set below.
+        If TypeOf cFindControl IsNot GrapeCity.Win.Editors.GcMask Then
             intErrCode = -1
             strErrMsg = "AccessDBの設定内容(コントロール種類=05)と画面情報が異なっています。"
             Return False

@@ -12,7 +12,7 @@ Partial Module NSACOMGAM
 
         '*** Controlオブジェクトの数値項目一括設定関数 ***
 
-        If TypeOf cFindControl Is Control = False Then
+        If TypeOf cFindControl Is GrapeCity.Win.Editors.GcNumber = False Then
             intErrCode = -1
             strErrMsg = "AccessDBの設定内容(コントロール種類=06)と画面情報が異なっています。"
             gMELVEDEX_ItemShown_GcNumber = False
@@ -173,5 +173,6 @@ Err_Renamed:
         ' ScreenItems must already be created. Entries are appended in call order, and that order
         ' is the intIndex read by gMELVEDEX_ItemShown_GcNumber.
         ScreenItems.Add(dTbl)
+        gMELVEDEX_GamenItemTbl_Set = True
     End Function
 End Module
