@@ -46,6 +46,7 @@ Partial Module NSACOMGAM
             'エラー
             intErrCode = -1 : strErrMsg = "呼び出す入力データテーブルに該当レコードが存在しません。　主キー項目(AutoNo)='" & g_dblAutoNo & "' "
             gMELVEDEX_UpdGamenSet = False
+            rds.Close() : rds = Nothing
             Exit Function
         End If
         ' The record is tab-separated and, as built by gMELVEDEX_DBDataTbl_Create, ends with a tab. So
@@ -135,8 +136,12 @@ Partial Module NSACOMGAM
 
 ErrorHandler:
         intErrCode = Err.Number
-        ' The message names the item of the layout row current when the error occurred.
-        strErrMsg = "指定の項目名（" & rds.Fields("S9110_GAMENITEMNM").Value & "）でエラーが発生しました。" & Chr(13) & Chr(10) & Err.Description
+        ' When a recordset is open, the message names the item of the layout row current when the error occurred.
+        If Not rds Is Nothing AndAlso rds.State = ADODB.ObjectStateEnum.adStateOpen Then
+            strErrMsg = "指定の項目名（" & rds.Fields("S9110_GAMENITEMNM").Value & "）でエラーが発生しました。" & Chr(13) & Chr(10) & Err.Description
+        Else
+            strErrMsg = Err.Description
+        End If
         gMELVEDEX_UpdGamenSet = False
         Exit Function
     End Function
@@ -220,6 +225,7 @@ ErrorHandler:
             intGAMENSET_4 = 0
             intGAMENSET_5 = 0
         End If
+        rds.Close() : rds = Nothing
         '画面項目の取得と設定を行う
         '------------------------------------------------------------------------------------
         '   CSV項目順設定テーブルよりの項目順取得
@@ -350,6 +356,7 @@ ErrorHandler:
             Next
 
         End If
+        rdsCSVOSeq.Close() : rdsCSVOSeq = Nothing
         ' g_strUpdKBN "1" selects gMELVEDEX_DBDataTbl_Update; any other value, including empty, selects
         ' gMELVEDEX_DBDataTbl_Insert.
         If g_strUpdKBN = "1" Then  '新規追加モードの場合は追加新規とする。
@@ -399,6 +406,8 @@ ErrorHandler:
 ErrorHandler:
         intErrCode = Err.Number
         strErrMsg = Err.Description
+        If Not rds Is Nothing AndAlso rds.State = ADODB.ObjectStateEnum.adStateOpen Then rds.Close()
+        If Not rdsCSVOSeq Is Nothing AndAlso rdsCSVOSeq.State = ADODB.ObjectStateEnum.adStateOpen Then rdsCSVOSeq.Close()
         gMELVEDEX_DBDataTbl_Create = False
         Exit Function
     End Function
