@@ -414,8 +414,8 @@ Partial Module NSACOMGAM
 
 
         ' Any runtime error in this function lands here and returns False. That includes a failed
-        ' query, a missing control or a failed tab cast. The recordset is then left open and no
-        ' tab is brought forward.
+        ' query, a missing control or a failed tab cast. The recordset is then closed if open and
+        ' no tab is brought forward.
         On Error GoTo gMELVEDEX_GamenExec_Check_Err
 
         ' blnErrSw stays True until any field check fails. It decides the return value once the
@@ -525,7 +525,7 @@ Partial Module NSACOMGAM
 
         End If
 
-        ' The recordset is closed only on the normal path.
+        ' The recordset is closed here on the normal path and in the error handler otherwise.
         adoRcdSet.Close()
         adoRcdSet = Nothing
 
@@ -552,6 +552,10 @@ Partial Module NSACOMGAM
         Exit Function
         '
 gMELVEDEX_GamenExec_Check_Err:
+        If Not adoRcdSet Is Nothing AndAlso adoRcdSet.State = ADODB.ObjectStateEnum.adStateOpen Then
+            adoRcdSet.Close()
+        End If
+        adoRcdSet = Nothing
         gMELVEDEX_GamenExec_Check = False
 
     End Function
