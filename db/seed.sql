@@ -34,7 +34,7 @@
 --     02 旧法施設定員数 gcnKyuhou filled
 --     11 異動区分 3 (終了) with 事業廃止年月日 gcdJHaiYMD empty
 --     12 異動区分 1 (新規) with 事業廃止年月日 filled
---     21 指定有効終了年月日 gcdSiteiShuYMD not after 指定有効開始年月日 gcdSiteiKaiYMD
+--     21 指定有効開始年月日 gcdSiteiKaiYMD after 指定有効終了年月日 gcdSiteiShuYMD
 --     22 効力停止開始年月日 gcdKTesiKaiYMD not before 効力停止終了年月日 gcdKTesiShuYMD
 --     23 事業廃止年月日 before 事業開始年月日 gcdJKaiYMD
 --     24 登録開始 gcdKTorokuStYMD after 登録終了 gcdKTorokuEdYMD /
@@ -494,7 +494,7 @@ SELECT *, '20000101', '99991231' FROM (VALUES
 ('CYVOVEL','0020','02','gcnKyuhou',NULL,NULL,NULL,0),
 ('CYVOVEL','0020','11','cmbIdouKBN','3','gcdJHaiYMD',NULL,0),
 ('CYVOVEL','0020','12','cmbIdouKBN','1','gcdJHaiYMD',NULL,0),
-('CYVOVEL','0020','21','gcdSiteiShuYMD',NULL,'gcdSiteiKaiYMD',NULL,0),
+('CYVOVEL','0020','21','gcdSiteiKaiYMD',NULL,'gcdSiteiShuYMD',NULL,0),
 ('CYVOVEL','0020','22','gcdKTesiKaiYMD',NULL,'gcdKTesiShuYMD',NULL,0),
 ('CYVOVEL','0020','23','gcdJHaiYMD',NULL,'gcdJKaiYMD',NULL,0),
 ('CYVOVEL','0020','24','gcdKTorokuStYMD',NULL,'gcdKTorokuEdYMD',NULL,0),
@@ -510,7 +510,7 @@ SELECT *, '20000101', '99991231' FROM (VALUES
 ('NSAA2A','0020','02','gcnKyuhou',NULL,NULL,NULL,0),
 ('NSAA2A','0020','11','cmbIdouKBN','3','gcdJHaiYMD',NULL,0),
 ('NSAA2A','0020','12','cmbIdouKBN','1','gcdJHaiYMD',NULL,0),
-('NSAA2A','0020','21','gcdSiteiShuYMD',NULL,'gcdSiteiKaiYMD',NULL,0),
+('NSAA2A','0020','21','gcdSiteiKaiYMD',NULL,'gcdSiteiShuYMD',NULL,0),
 ('NSAA2A','0020','22','gcdKTesiKaiYMD',NULL,'gcdKTesiShuYMD',NULL,0),
 ('NSAA2A','0020','23','gcdJHaiYMD',NULL,'gcdJKaiYMD',NULL,0),
 ('NSAA2A','0020','24','gcdSroFtanStYMD',NULL,'gcdSroFtanEdYMD',NULL,0),

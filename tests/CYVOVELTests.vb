@@ -68,8 +68,8 @@ Public Class CYVOVELTests
         frm.gcdSiteiKaiYMD.Text = "2023/04/01"
         frm.gcdSiteiShuYMD.Text = "2022/04/01"
         Assert.False(gMELVEDEX_GamenExec_Kanren_Check(frm, "CYVOVEL", "0020"))
-        Assert.Same(frm.gcdSiteiKaiYMD, g_objErrItemNM)
-        Assert.True(frm.tabView.SelectedTab.Contains(frm.gcdSiteiKaiYMD))
+        Assert.Same(frm.gcdSiteiShuYMD, g_objErrItemNM)
+        Assert.True(frm.tabView.SelectedTab.Contains(frm.gcdSiteiShuYMD))
 
         frm.gcdSiteiShuYMD.Text = "2029/03/31"
         frm.cmdExec.PerformClick()

@@ -103,7 +103,7 @@ Public Class RuleTests
             {"gcnKyuhou", "5"},
             {"cmbIdouKBN", "3:終了"},
             {"gcdJHaiYMD", "2024/01/01"},
-            {"gcdSiteiKaiYMD", "2023/04/01", "gcdSiteiShuYMD", "2023/04/01"},
+            {"gcdSiteiKaiYMD", "2023/04/01", "gcdSiteiShuYMD", "2023/03/31"},
             {"gcdKTesiKaiYMD", "2024/01/01", "gcdKTesiShuYMD", "2023/01/01"},
             {"cmbIdouKBN", "2:変更", "gcdJHaiYMD", "2022/01/01", "gcdJKaiYMD", "2023/01/01"},
             {"gcdKTorokuStYMD", "2024/01/01", "gcdKTorokuEdYMD", "2023/01/01"},

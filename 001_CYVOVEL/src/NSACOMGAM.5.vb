@@ -172,7 +172,7 @@ Partial Module NSACOMGAM
         ' CDbl compares the two values as numbers, so different lengths compare by size, not as
         ' text. Non-numeric text raises an error and ends at Err_Renamed with False and no
         ' highlight.
-        If CDbl(strChkItemDate_1) <= CDbl(strChkItemDate_2) Then
+        If CDbl(strChkItemDate_1) > CDbl(strChkItemDate_2) Then
             objFCTXT1.ForeColor = Color.Black
             objFCTXT1.BackColor = Color.Magenta
             objFCTXT2.ForeColor = Color.Black
