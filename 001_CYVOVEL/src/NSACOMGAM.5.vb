@@ -173,16 +173,21 @@ Partial Module NSACOMGAM
         ' text. Non-numeric text raises an error and ends at Err_Renamed with False and no
         ' highlight.
         If CDbl(strChkItemDate_1) > CDbl(strChkItemDate_2) Then
-            objFCTXT1.ForeColor = Color.Black
-            objFCTXT1.BackColor = Color.Magenta
-            objFCTXT2.ForeColor = Color.Black
-            objFCTXT2.BackColor = Color.Magenta
+            If Not objFCTXT1 Is Nothing Then
+                objFCTXT1.ForeColor = Color.Black
+                objFCTXT1.BackColor = Color.Magenta
+            End If
+            If Not objFCTXT2 Is Nothing Then
+                objFCTXT2.ForeColor = Color.Black
+                objFCTXT2.BackColor = Color.Magenta
+            End If
 
             ' Only the first failing check keeps its control here. Later failures leave the
             ' recorded control unchanged while g_intErrSW stays 1.
             If g_intErrSW = 0 Then
                 g_intErrSW = 1
                 g_objErrItemNM = objFCTXT2
+                If objFCTXT2 Is Nothing Then g_objErrItemNM = objFCTXT1
             End If
 
             Return False
@@ -345,15 +350,20 @@ Err_Renamed:
         ' The pair fails when the first value is greater than or equal to the second, so only
         ' first < second passes.
         If CDbl(strChkItemDate_1) >= CDbl(strChkItemDate_2) Then
-            objFCTXT1.ForeColor = Color.Black
-            objFCTXT1.BackColor = Color.Magenta
-            objFCTXT2.ForeColor = Color.Black
-            objFCTXT2.BackColor = Color.Magenta
+            If Not objFCTXT1 Is Nothing Then
+                objFCTXT1.ForeColor = Color.Black
+                objFCTXT1.BackColor = Color.Magenta
+            End If
+            If Not objFCTXT2 Is Nothing Then
+                objFCTXT2.ForeColor = Color.Black
+                objFCTXT2.BackColor = Color.Magenta
+            End If
 
             ' Only the first failing check keeps its control while g_intErrSW stays 1.
             If g_intErrSW = 0 Then
                 g_intErrSW = 1
                 g_objErrItemNM = objFCTXT2
+                If objFCTXT2 Is Nothing Then g_objErrItemNM = objFCTXT1
             End If
 
             Return False

@@ -166,16 +166,21 @@ Partial Module NSACOMGAM
         ' Equal values pass. A value that does not convert raises an error, and the handler then
         ' returns False.
         If CDbl(strChkItemDT_N1) < CDbl(strChkItemDT_N2) Then
-            txtControl1.ForeColor = Color.Black
-            txtControl1.BackColor = Color.Magenta
-            txtControl2.ForeColor = Color.Black
-            txtControl2.BackColor = Color.Magenta
+            If Not txtControl1 Is Nothing Then
+                txtControl1.ForeColor = Color.Black
+                txtControl1.BackColor = Color.Magenta
+            End If
+            If Not txtControl2 Is Nothing Then
+                txtControl2.ForeColor = Color.Black
+                txtControl2.BackColor = Color.Magenta
+            End If
             'エラー項目にセット
             If g_intErrSW = 0 Then
                 g_intErrSW = 1
-                ' The second field is the one recorded for focus, even though both fields are
-                ' coloured.
+                ' The second field is the one recorded for focus when it is a screen control,
+                ' even though both fields are coloured.
                 g_objErrItemNM = txtControl2
+                If txtControl2 Is Nothing Then g_objErrItemNM = txtControl1
             End If
             Return False
 
@@ -341,14 +346,19 @@ gMELVEDEX_GamenExec_Kanren_23_Check_ERR:
         ' Fails only on strictly greater, so equal values pass. The conversion has the same CDbl
         ' rules as the Kanren_23 check.
         If CDbl(strChkItemDT_N1) > CDbl(strChkItemDT_N2) Then
-            txtControl1.ForeColor = Color.Black
-            txtControl1.BackColor = Color.Magenta
-            txtControl2.ForeColor = Color.Black
-            txtControl2.BackColor = Color.Magenta
+            If Not txtControl1 Is Nothing Then
+                txtControl1.ForeColor = Color.Black
+                txtControl1.BackColor = Color.Magenta
+            End If
+            If Not txtControl2 Is Nothing Then
+                txtControl2.ForeColor = Color.Black
+                txtControl2.BackColor = Color.Magenta
+            End If
             'エラー項目にセット
             If g_intErrSW = 0 Then
                 g_intErrSW = 1
                 g_objErrItemNM = txtControl2
+                If txtControl2 Is Nothing Then g_objErrItemNM = txtControl1
             End If
             Return False
 
