@@ -195,7 +195,7 @@ Partial Module NSACOMGAM
 
 
 			Case "02"        '〜と〜の間(2)
-				If Len(txtText.Text) < ScreenItems(intIndex).MinValue1 And Len(txtText.Text) > ScreenItems(intIndex).MaxValue1 Then
+				If Len(txtText.Text) < ScreenItems(intIndex).MinValue1 Or Len(txtText.Text) > ScreenItems(intIndex).MaxValue1 Then
 					blnCheck = True
 				Else
 					blnCheck = False
@@ -266,7 +266,7 @@ Partial Module NSACOMGAM
 					End If
 
 				Case "02"        '〜と〜の間(2)
-					If Len(txtText.Text) < ScreenItems(intIndex).MinValue2 And Len(txtText.Text) > ScreenItems(intIndex).MaxValue2 Then
+					If Len(txtText.Text) < ScreenItems(intIndex).MinValue2 Or Len(txtText.Text) > ScreenItems(intIndex).MaxValue2 Then
 						blnCheck = True
 					Else
 						blnCheck = False
