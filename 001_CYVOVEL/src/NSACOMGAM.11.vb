@@ -167,11 +167,11 @@ gMELVEDEX_ComboShown_Err:
                         blnRet = gMELVEDEX_ItemShown_ComboBox(objFindControl, i, intErrCode, strErrMsg)
                     Case "03" 'ラベル
                         blnRet = gMELVEDEX_ItemShown_Label(objFindControl, i, intErrCode, strErrMsg)
-                    Case "04" 'グレイシア日付
+                    Case "04" 'GrapeCity日付
                         blnRet = gMELVEDEX_ItemShown_GcDate(objFindControl, i, intErrCode, strErrMsg)
-                    Case "05" 'グレイシアマスク
+                    Case "05" 'GrapeCityマスク
                         blnRet = gMELVEDEX_ItemShown_GcMask(objFindControl, i, intErrCode, strErrMsg)
-                    Case "06" 'グレイシア数値
+                    Case "06" 'GrapeCity数値
                         blnRet = gMELVEDEX_ItemShown_GcNumber(objFindControl, i, intErrCode, strErrMsg)
                     Case Else
                         blnRet = True
@@ -291,11 +291,11 @@ gMELVEDEX_ItemShown_Err:
                         myToolTip.SetToolTip(DirectCast(objFindControl, ComboBox), strSETHELP)
                     Case "03" 'ラベル
                         myToolTip.SetToolTip(DirectCast(objFindControl, Label), strSETHELP)
-                    Case "04" 'グレイシア日付
+                    Case "04" 'GrapeCity日付
                         myToolTip.SetToolTip(objFindControl, strSETHELP)
-                    Case "05" 'グレイシアマスク
+                    Case "05" 'GrapeCityマスク
                         myToolTip.SetToolTip(objFindControl, strSETHELP)
-                    Case "06" 'グレイシア数値
+                    Case "06" 'GrapeCity数値
                         myToolTip.SetToolTip(objFindControl, strSETHELP)
                 End Select
                 rs.Close()
@@ -441,7 +441,7 @@ gMELVEDEX_ItemShown_label_Err:
     End Function
 
     ' ************************************************************************************************
-    ' 機能      : コントロール種類が"04"グレイシア日付の場合、属性をセットする処理
+    ' 機能      : コントロール種類が"04"GrapeCity日付の場合、属性をセットする処理
     ' 
     ' 返り値    : True    = 属性セット成功
     '             False   = 属性セット失敗
@@ -453,7 +453,7 @@ gMELVEDEX_ItemShown_label_Err:
     '             intErrCode    = エラーが発生した時のエラー番号
     '             strErrMsg     = エラーが発生した時のエラーメッセージ
     ' 
-    ' 備考      : ヘッダチェックにGcMask(Grayser)が必須
+    ' 備考      : ヘッダチェックにGcMask(GrapeCity)が必須
     ' ************************************************************************************************
     Public Function gMELVEDEX_ItemShown_GcDate(cFindControl As Control, intIndex As Integer,
                                           ByRef intErrCode As Integer, ByRef strErrMsg As String) As Boolean
@@ -468,7 +468,7 @@ gMELVEDEX_ItemShown_label_Err:
             Return False
         End If
 
-        'グレイシア日付設定
+        'GrapeCity日付設定
         cFindControl.ImeMode = CType(ScreenItems(intIndex).intImeMode, System.Windows.Forms.ImeMode)  'IME設定
 
         Return True
@@ -481,7 +481,7 @@ gMELVEDEX_ItemShown_GcDate_Err:
     End Function
 
     ' ************************************************************************************************
-    ' 機能      : コントロール種類が"05"グレイシアマスクの場合、属性をセットする処理
+    ' 機能      : コントロール種類が"05"GrapeCityマスクの場合、属性をセットする処理
     ' 
     ' 返り値    : True    = 属性セット成功
     '             False   = 属性セット失敗
@@ -493,7 +493,7 @@ gMELVEDEX_ItemShown_GcDate_Err:
     '             intErrCode    = エラーが発生した時のエラー番号
     '             strErrMsg     = エラーが発生した時のエラーメッセージ
     ' 
-    ' 備考      : ヘッダチェックにGcMask(Grayser)が必須
+    ' 備考      : ヘッダチェックにGcMask(GrapeCity)が必須
     ' ************************************************************************************************
     Public Function gMELVEDEX_ItemShown_GcMask(cFindControl As Control, intIndex As Integer,
                                           ByRef intErrCode As Integer, ByRef strErrMsg As String) As Boolean
@@ -507,7 +507,7 @@ gMELVEDEX_ItemShown_GcDate_Err:
             Return False
         End If
 
-        'グレイシアマスク設定
+        'GrapeCityマスク設定
         CObj(cFindControl).ImeMode = ScreenItems(intIndex).intImeMode  'IME設定
         ' Format 80 selects the hyphenated mask of two to four, two to four and four characters.
         ' Any other value, including empty, gets the postal-code mask of three and four characters
