@@ -72,10 +72,7 @@ Partial Module NSACOMGAM
                 ' combo follows the row order the query returns.
                 If strGAMENITEMNM <> rs.Fields(0).Value Then
                     'ComboBoxはオブジェクト配列で返されてくるので、最初のオブジェクトを特定する
-                    objFindControl = Nothing
-                    If ctlGamen.Controls.Find(rs.Fields(0).Value, True).Length > 0 Then
-                        objFindControl = ctlGamen.Controls.Find(rs.Fields(0).Value, True)(0)   '項目名と一致する最初のコントロールを取得
-                    End If
+                    objFindControl = CType(ctlGamen.Controls.Find(rs.Fields(0).Value, True), Control()).FirstOrDefault()   '項目名と一致する最初のコントロールを取得
                     ' End stops the whole application, not only this function, so a table row
                     ' naming a control absent from the form ends the program after the message.
                     If objFindControl Is Nothing Then
@@ -148,10 +145,7 @@ gMELVEDEX_ComboShown_Err:
         Else
             For i = 0 To ScreenItems.Count - 1
                 '****本来はController指定でControls.Findするべきだが、ctlGamen.Controlsの検索だと名前だけでは見つからない
-                objFindControl = Nothing
-                If ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True).Length > 0 Then
-                    objFindControl = ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True)(0)   '項目名と一致する最初のコントロールを取得
-                End If
+                objFindControl = CType(ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True), Control()).FirstOrDefault()   '項目名と一致する最初のコントロールを取得
 
                 If objFindControl Is Nothing Then
                     MsgBox("IME、入力可能桁数の設定で画面項目テーブルの項目名（" & ScreenItems(i).strGamenItemNm & "）が画面に存在しません。" & vbCrLf &
@@ -247,10 +241,7 @@ gMELVEDEX_ItemShown_Err:
         Else
             For i = 0 To ScreenItems.Count - 1
                 'ctlGamen.Controlsの検索だと名前だけでは見つからない
-                objFindControl = Nothing
-                If ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True).Length > 0 Then
-                    objFindControl = ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True)(0)
-                End If
+                objFindControl = CType(ctlGamen.Controls.Find(ScreenItems(i).strGamenItemNm, True), Control()).FirstOrDefault()
                 If objFindControl Is Nothing Then
                     MsgBox("ポップアップ情報（HELP情報）の設定で画面項目テーブルの項目名（" & ScreenItems(i).strGamenItemNm & "）が画面に存在しません。" & vbCrLf &
                     vbCrLf & "処理を終了します。", MsgBoxStyle.Critical, "障害者総合支援エントリー機能")
