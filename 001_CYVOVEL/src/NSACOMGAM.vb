@@ -40,7 +40,7 @@ Partial Module NSACOMGAM
         strReason = ""
 
         'データベースを開く
-        If gMELVEDEX_MDbConnection("N_SEntryDB;pwd=password", intCode, strReason) = False Then
+        If gMELVEDEX_MDbConnection("N_SEntryDB;pwd=" & ConfigurationManager.AppSettings("DBPassword"), intCode, strReason) = False Then
             ' End stops the process at once, so the caller never receives a False return for a
             ' connection failure.
             MsgBox("DB(N_SEntryDB）接続エラーが発生しました。" & vbCrLf & _
@@ -51,7 +51,7 @@ Partial Module NSACOMGAM
         End If
 
         'データベースを開く（受信データテーブル）
-        If gMELVEDEX_MDtDbConnection("N_SEntryDtDB;pwd=password", intCode, strReason) = False Then
+        If gMELVEDEX_MDtDbConnection("N_SEntryDtDB;pwd=" & ConfigurationManager.AppSettings("DBPassword"), intCode, strReason) = False Then
             MsgBox("DB(N_SEntryDtDB）接続エラーが発生しました。" & vbCrLf & _
                    " Code=" & intCode & vbCrLf & _
                    " Reason=" & strReason & vbCrLf & vbCrLf & _
